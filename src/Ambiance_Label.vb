@@ -1,0 +1,3 @@
+Public Class Ambiance_Label
+    Inherits Label
+End Class
