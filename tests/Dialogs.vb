@@ -4,9 +4,8 @@ Module Dialogs
     Private ReadOnly Steps As New Queue(Of String())
     Private WithEvents Ticker As New Timer With {.Interval = 50}
 
-    ' The text of the last message box, and the title of the last dialog.
+    ' The text of the last message box.
     Public Message As String
-    Public Title As String
 
     Public Sub Answer(ByVal button As String, Optional ByVal choice As String = "")
         Steps.Enqueue({button, choice})
@@ -17,7 +16,6 @@ Module Dialogs
     Public Sub Start()
         Steps.Clear()
         Message = Nothing
-        Title = Nothing
         Ticker.Stop()
         Ticker.Start()
     End Sub
@@ -26,7 +24,6 @@ Module Dialogs
         Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.DialogResult = DialogResult.None)
         If dialog Is Nothing Then Return
         Dim [step] = If(Steps.Count > 0, Steps.Dequeue(), {"", ""})
-        Title = dialog.Text
         Message = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(dialog)
         For Each c As Control In dialog.Controls
             If [step](1) = "" Then Exit For
@@ -34,6 +31,12 @@ Module Dialogs
             If TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then c.Text = [step](1)
         Next
         Dim pressed = dialog.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = [step](0))
-        If pressed Is Nothing Then dialog.DialogResult = DialogResult.Abort Else pressed.PerformClick()
+        ' The press comes from the dialog's own loop, where the ticker can answer what it opens.
+        Ticker.Stop()
+        dialog.BeginInvoke(New MethodInvoker(
+            Sub()
+                Ticker.Start()
+                If pressed Is Nothing Then dialog.DialogResult = DialogResult.Abort Else pressed.PerformClick()
+            End Sub))
     End Sub
 End Module

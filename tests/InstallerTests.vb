@@ -3,8 +3,8 @@
 Public Class InstallerTests
     Implements IDisposable
 
-    ' Under the home folder, where Mono's folder dialog can find a path.
-    Private ReadOnly Folder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), Path.GetRandomFileName())
+    ' On the desktop, where Mono's folder dialog starts and its file dialog goes back to.
+    Private ReadOnly Folder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory), Path.GetRandomFileName())
     Private ReadOnly Cleo As String = Path.Combine(Folder, "CLEO")
     Private ReadOnly Game As String = Path.Combine(Folder, "Game")
     Private ReadOnly Modfile As String = Path.Combine(Folder, "Car.cs")
