@@ -1,5 +1,5 @@
-' One test a job of the installer, through the program's default forms, its handlers and My.Settings,
-' on folders made for each test.
+' A test a job of the installer, then the rules the jobs rest on, through the program's default
+' forms, its handlers and My.Settings, on folders made for each test.
 Public Class InstallerTests
     Implements IDisposable
 
