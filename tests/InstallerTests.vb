@@ -68,8 +68,9 @@ Public Class InstallerTests
         Dim closer As New Timer With {.Interval = 100}
         AddHandler closer.Tick, Sub()
                                     closer.Stop()
-                                    shown = String.Join("|", MainForm.path1.Text, MainForm.path2.Text, MainForm.game.Text)
-                                    MainForm.Close()
+                                    Dim main = Application.OpenForms.Cast(Of Form)().Last()
+                                    shown = String.Join("|", From label In {"path1", "path2", "game"} Select main.Controls.Find(label, True).FirstOrDefault()?.Text)
+                                    main.Close()
                                 End Sub
         closer.Start()
         My.MyApplication.Main({})
