@@ -10,9 +10,9 @@ Public Class Form2
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ProgressBar1.Increment(20)
         ' With the default range 0 to 100, the third tick reaches 60, so the copy runs once;
-        ' CopyFile throws if the target exists.
+        ' a mod installed again replaces its earlier copy.
         If ProgressBar1.Value = 60 Then
-            My.Computer.FileSystem.CopyFile(Form1.moddder.Text, Form1.path1.Text & "\" & Form1.wwww.Text)
+            My.Computer.FileSystem.CopyFile(Form1.moddder.Text, Form1.path1.Text & "\" & Form1.wwww.Text, True)
         End If
         If ProgressBar1.Value = ProgressBar1.Maximum Then
             Me.Close()

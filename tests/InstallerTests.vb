@@ -169,6 +169,12 @@ Public Class InstallerTests
         Raise(installing.Timer1, "OnTick", 2)
         Assert.False(installing.Visible)
         Assert.Equal("The MOD : Car.cs Has Successfully Installed on GTA San Andreas. Would You like to run the game?", Dialogs.Message)
+        ' Installed again, the mod replaces its earlier copy.
+        File.WriteAllText(Modfile, "mod 2")
+        Raise(MainForm.Ambiance_Button_11, "OnClick")
+        Dialogs.Answer("No")
+        Raise(InstallingForm.Timer1, "OnTick", 5)
+        Assert.Equal("mod 2", File.ReadAllText(Copy))
     End Sub
 
     <Fact>
