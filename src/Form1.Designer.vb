@@ -30,13 +30,13 @@ Partial Class Form1
         Me.game = New GTA_San_Andreas_Mod_Installer.Ambiance_Label()
         Me.Ambiance_Label2 = New GTA_San_Andreas_Mod_Installer.Ambiance_Label()
         Me.Ambiance_Button_11 = New GTA_San_Andreas_Mod_Installer.Ambiance_Button_1()
-        Me.wwww = New GTA_San_Andreas_Mod_Installer.Ambiance_Label()
+        Me.modName = New GTA_San_Andreas_Mod_Installer.Ambiance_Label()
         Me.Ambiance_Label5 = New GTA_San_Andreas_Mod_Installer.Ambiance_Label()
         Me.path2 = New GTA_San_Andreas_Mod_Installer.Ambiance_Label()
         Me.Ambiance_Label3 = New GTA_San_Andreas_Mod_Installer.Ambiance_Label()
         Me.path1 = New GTA_San_Andreas_Mod_Installer.Ambiance_Label()
         Me.Ambiance_Label1 = New GTA_San_Andreas_Mod_Installer.Ambiance_Label()
-        Me.moddder = New GTA_San_Andreas_Mod_Installer.Ambiance_Label()
+        Me.modPath = New GTA_San_Andreas_Mod_Installer.Ambiance_Label()
         Me.GroupBox1.SuspendLayout()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -48,7 +48,7 @@ Partial Class Form1
         Me.GroupBox1.Controls.Add(Me.game)
         Me.GroupBox1.Controls.Add(Me.Ambiance_Label2)
         Me.GroupBox1.Controls.Add(Me.Ambiance_Button_11)
-        Me.GroupBox1.Controls.Add(Me.wwww)
+        Me.GroupBox1.Controls.Add(Me.modName)
         Me.GroupBox1.Controls.Add(Me.PictureBox2)
         Me.GroupBox1.Controls.Add(Me.Ambiance_Label5)
         Me.GroupBox1.Controls.Add(Me.path2)
@@ -129,17 +129,17 @@ Partial Class Form1
         Me.Ambiance_Button_11.Text = "Install MOD"
         Me.Ambiance_Button_11.TextAlignment = System.Drawing.StringAlignment.Center
         '
-        'wwww
+        'modName
         '
-        Me.wwww.BackColor = System.Drawing.Color.Transparent
-        Me.wwww.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.wwww.Font = New System.Drawing.Font("Segoe UI Semibold", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.wwww.ForeColor = System.Drawing.Color.White
-        Me.wwww.Location = New System.Drawing.Point(128, 212)
-        Me.wwww.Name = "wwww"
-        Me.wwww.Size = New System.Drawing.Size(267, 21)
-        Me.wwww.TabIndex = 6
-        Me.wwww.Text = "(Click to Select MOD)"
+        Me.modName.BackColor = System.Drawing.Color.Transparent
+        Me.modName.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.modName.Font = New System.Drawing.Font("Segoe UI Semibold", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.modName.ForeColor = System.Drawing.Color.White
+        Me.modName.Location = New System.Drawing.Point(128, 212)
+        Me.modName.Name = "modName"
+        Me.modName.Size = New System.Drawing.Size(267, 21)
+        Me.modName.TabIndex = 6
+        Me.modName.Text = "(Click to Select MOD)"
         '
         'Ambiance_Label5
         '
@@ -205,17 +205,17 @@ Partial Class Form1
         Me.Ambiance_Label1.TabIndex = 0
         Me.Ambiance_Label1.Text = "Cleo Folder:"
         '
-        'moddder
+        'modPath
         '
-        Me.moddder.AutoSize = True
-        Me.moddder.BackColor = System.Drawing.Color.Transparent
-        Me.moddder.Font = New System.Drawing.Font("Segoe UI", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.moddder.ForeColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.moddder.Location = New System.Drawing.Point(336, 71)
-        Me.moddder.Name = "moddder"
-        Me.moddder.Size = New System.Drawing.Size(115, 25)
-        Me.moddder.TabIndex = 9
-        Me.moddder.Text = "Install MOD:"
+        Me.modPath.AutoSize = True
+        Me.modPath.BackColor = System.Drawing.Color.Transparent
+        Me.modPath.Font = New System.Drawing.Font("Segoe UI", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.modPath.ForeColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.modPath.Location = New System.Drawing.Point(336, 71)
+        Me.modPath.Name = "modPath"
+        Me.modPath.Size = New System.Drawing.Size(115, 25)
+        Me.modPath.TabIndex = 9
+        Me.modPath.Text = "Install MOD:"
         '
         'Form1
         '
@@ -226,7 +226,7 @@ Partial Class Form1
         Me.ClientSize = New System.Drawing.Size(690, 455)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.PictureBox3)
-        Me.Controls.Add(Me.moddder)
+        Me.Controls.Add(Me.modPath)
         Me.Controls.Add(Me.PictureBox1)
         Me.DoubleBuffered = True
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
@@ -249,13 +249,13 @@ Partial Class Form1
     Friend WithEvents path1 As GTA_San_Andreas_Mod_Installer.Ambiance_Label
     Friend WithEvents Ambiance_Label1 As GTA_San_Andreas_Mod_Installer.Ambiance_Label
     Friend WithEvents Ambiance_Button_11 As GTA_San_Andreas_Mod_Installer.Ambiance_Button_1
-    Friend WithEvents wwww As GTA_San_Andreas_Mod_Installer.Ambiance_Label
+    Friend WithEvents modName As GTA_San_Andreas_Mod_Installer.Ambiance_Label
     Friend WithEvents Ambiance_Label5 As GTA_San_Andreas_Mod_Installer.Ambiance_Label
     Friend WithEvents path2 As GTA_San_Andreas_Mod_Installer.Ambiance_Label
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
-    Friend WithEvents moddder As GTA_San_Andreas_Mod_Installer.Ambiance_Label
+    Friend WithEvents modPath As GTA_San_Andreas_Mod_Installer.Ambiance_Label
     Friend WithEvents game As GTA_San_Andreas_Mod_Installer.Ambiance_Label
     Friend WithEvents Ambiance_Label2 As GTA_San_Andreas_Mod_Installer.Ambiance_Label
 

@@ -45,28 +45,28 @@ Public Class Form1
         path2.ForeColor = Color.White
     End Sub
 
-    Private Sub wwww_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles wwww.Click
-        Dim modpath As New OpenFileDialog
-        With modpath
+    Private Sub modName_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles modName.Click
+        Dim modDialog As New OpenFileDialog
+        With modDialog
             .Filter = "GTA San Andreas Single Mod File (*.cs)|*.cs"
             .Title = "Select GTA San Andreas Mod (.cs) file"
 
         End With
-        If modpath.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' moddder keeps the full path while wwww shows only the file name, and the install
-            ' check looks at wwww.
-            moddder.Text = modpath.FileName
-            wwww.Text = modpath.SafeFileName
+        If modDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
+            ' modPath keeps the full path while modName shows only the file name, and the install
+            ' check looks at modName.
+            modPath.Text = modDialog.FileName
+            modName.Text = modDialog.SafeFileName
         End If
 
     End Sub
 
-    Private Sub wwww_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles wwww.MouseEnter
-        wwww.ForeColor = Color.Red
+    Private Sub modName_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles modName.MouseEnter
+        modName.ForeColor = Color.Red
     End Sub
 
-    Private Sub wwww_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles wwww.MouseLeave
-        wwww.ForeColor = Color.White
+    Private Sub modName_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles modName.MouseLeave
+        modName.ForeColor = Color.White
     End Sub
 
     Private Sub GroupBox1_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox1.Enter
@@ -93,7 +93,7 @@ Public Class Form1
         ' unsaved.
         If path1.Text = "(Click to Select Path)" Or
             path2.Text = "(Click to Select Path)" Or
-            wwww.Text = "(Click to Select MOD)" Or
+            modName.Text = "(Click to Select MOD)" Or
             game.Text = "(Click to Target" Then
             MsgBox("Please make sure all requirements has been fill with correct information.", vbExclamation)
             Exit Sub

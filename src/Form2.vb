@@ -1,10 +1,10 @@
 Public Class Form2
 
     Private Sub Form2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.Text = "Installing MOD: " & Form1.wwww.Text
+        Me.Text = "Installing MOD: " & Form1.modName.Text
         Timer1.Enabled = True
         Timer1.Start()
-        we.Text = Form1.wwww.Text
+        we.Text = Form1.modName.Text
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
@@ -12,16 +12,16 @@ Public Class Form2
         ' With the default range 0 to 100, the third tick reaches 60, so the copy runs once;
         ' a mod installed again replaces its earlier copy.
         If ProgressBar1.Value = 60 Then
-            My.Computer.FileSystem.CopyFile(Form1.moddder.Text, Form1.path1.Text & "\" & Form1.wwww.Text, True)
+            My.Computer.FileSystem.CopyFile(Form1.modPath.Text, Form1.path1.Text & "\" & Form1.modName.Text, True)
         End If
         If ProgressBar1.Value = ProgressBar1.Maximum Then
             Me.Close()
             Timer1.Stop()
             ' This placeholder means no game executable was chosen.
             If Form1.game.Text = "(Click to Select Game)" Then
-                MsgBox("The MOD : " & Form1.wwww.Text & " Has Successfully Installed on GTA San Andreas", MsgBoxStyle.Information)
+                MsgBox("The MOD : " & Form1.modName.Text & " Has Successfully Installed on GTA San Andreas", MsgBoxStyle.Information)
             Else
-                Dim asercound = MsgBox("The MOD : " & Form1.wwww.Text & " Has Successfully Installed on GTA San Andreas. Would You like to run the game?", MsgBoxStyle.YesNo Or MsgBoxStyle.Information)
+                Dim asercound = MsgBox("The MOD : " & Form1.modName.Text & " Has Successfully Installed on GTA San Andreas. Would You like to run the game?", MsgBoxStyle.YesNo Or MsgBoxStyle.Information)
                 If asercound = MsgBoxResult.Yes Then
                     ' Quotes keep spaces in the path intact; End then quits the whole program.
                     Shell("""" & Form1.path2.Text & "\" & Form1.game.Text & """", AppWinStyle.NormalFocus)

@@ -53,8 +53,8 @@ Public Class InstallerTests
     Private Sub Choose()
         MainForm.path1.Text = Cleo & "\"
         MainForm.path2.Text = Game & "\"
-        MainForm.moddder.Text = Modfile
-        MainForm.wwww.Text = "Car.cs"
+        MainForm.modPath.Text = Modfile
+        MainForm.modName.Text = "Car.cs"
         MainForm.game.Text = "gta_sa.exe"
     End Sub
 
@@ -107,9 +107,9 @@ Public Class InstallerTests
     <Fact>
     Public Sub ModFileShowsItsNameAndKeepsItsPath()
         Dialogs.Answer("Open", Modfile)
-        Raise(MainForm.wwww, "OnClick")
-        Assert.Equal("Car.cs", MainForm.wwww.Text)
-        Assert.Equal(Modfile, MainForm.moddder.Text)
+        Raise(MainForm.modName, "OnClick")
+        Assert.Equal("Car.cs", MainForm.modName.Text)
+        Assert.Equal(Modfile, MainForm.modPath.Text)
     End Sub
 
     <Fact>
@@ -123,7 +123,7 @@ Public Class InstallerTests
 
     <Fact>
     Public Sub ClickableLabelsTurnRedOnHover()
-        For Each label In {MainForm.path1, MainForm.path2, MainForm.wwww, MainForm.game}
+        For Each label In {MainForm.path1, MainForm.path2, MainForm.modName, MainForm.game}
             Raise(label, "OnMouseEnter")
             Assert.Equal(Color.Red, label.ForeColor)
             Raise(label, "OnMouseLeave")
@@ -142,9 +142,9 @@ Public Class InstallerTests
 
     <Fact>
     Public Sub InstallIsRefusedWhileAPathOrTheModIsAtItsPlaceholder()
-        For Each label In {MainForm.path1, MainForm.path2, MainForm.wwww}
+        For Each label In {MainForm.path1, MainForm.path2, MainForm.modName}
             Choose()
-            label.Text = If(label Is MainForm.wwww, "(Click to Select MOD)", "(Click to Select Path)")
+            label.Text = If(label Is MainForm.modName, "(Click to Select MOD)", "(Click to Select Path)")
             Dialogs.Answer("OK")
             Raise(MainForm.Ambiance_Button_11, "OnClick")
             Assert.Contains("Please make sure all requirements", Dialogs.Message)
