@@ -28,7 +28,7 @@ Partial Class Form2
         Me.PictureBox1 = New System.Windows.Forms.PictureBox
         Me.Button1 = New System.Windows.Forms.Button
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
-        Me.we = New GTA_San_Andreas_Mod_Installer.Ambiance_Label
+        Me.modName = New GTA_San_Andreas_Mod_Installer.Ambiance_Label
         Me.Ambiance_Label1 = New GTA_San_Andreas_Mod_Installer.Ambiance_Label
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -59,17 +59,17 @@ Partial Class Form2
         Me.Button1.Text = "&Cancel"
         Me.Button1.UseVisualStyleBackColor = True
         '
-        'we
+        'modName
         '
-        Me.we.AutoSize = True
-        Me.we.BackColor = System.Drawing.Color.Transparent
-        Me.we.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.we.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.we.Location = New System.Drawing.Point(132, 19)
-        Me.we.Name = "we"
-        Me.we.Size = New System.Drawing.Size(77, 17)
-        Me.we.TabIndex = 4
-        Me.we.Text = "UNKNOWN"
+        Me.modName.AutoSize = True
+        Me.modName.BackColor = System.Drawing.Color.Transparent
+        Me.modName.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.modName.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.modName.Location = New System.Drawing.Point(132, 19)
+        Me.modName.Name = "modName"
+        Me.modName.Size = New System.Drawing.Size(77, 17)
+        Me.modName.TabIndex = 4
+        Me.modName.Text = "UNKNOWN"
         '
         'Ambiance_Label1
         '
@@ -89,7 +89,7 @@ Partial Class Form2
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(351, 111)
         Me.ControlBox = False
-        Me.Controls.Add(Me.we)
+        Me.Controls.Add(Me.modName)
         Me.Controls.Add(Me.Ambiance_Label1)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.PictureBox1)
@@ -109,5 +109,5 @@ Partial Class Form2
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents Ambiance_Label1 As GTA_San_Andreas_Mod_Installer.Ambiance_Label
-    Friend WithEvents we As GTA_San_Andreas_Mod_Installer.Ambiance_Label
+    Friend WithEvents modName As GTA_San_Andreas_Mod_Installer.Ambiance_Label
 End Class

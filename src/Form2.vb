@@ -4,7 +4,7 @@ Public Class Form2
         Me.Text = "Installing MOD: " & Form1.modName.Text
         Timer1.Enabled = True
         Timer1.Start()
-        we.Text = Form1.modName.Text
+        modName.Text = Form1.modName.Text
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
@@ -21,8 +21,8 @@ Public Class Form2
             If Form1.game.Text = "(Click to Select Game)" Then
                 MsgBox("The MOD : " & Form1.modName.Text & " Has Successfully Installed on GTA San Andreas", MsgBoxStyle.Information)
             Else
-                Dim asercound = MsgBox("The MOD : " & Form1.modName.Text & " Has Successfully Installed on GTA San Andreas. Would You like to run the game?", MsgBoxStyle.YesNo Or MsgBoxStyle.Information)
-                If asercound = MsgBoxResult.Yes Then
+                Dim answer = MsgBox("The MOD : " & Form1.modName.Text & " Has Successfully Installed on GTA San Andreas. Would You like to run the game?", MsgBoxStyle.YesNo Or MsgBoxStyle.Information)
+                If answer = MsgBoxResult.Yes Then
                     ' Quotes keep spaces in the path intact; End then quits the whole program.
                     Shell("""" & Form1.path2.Text & "\" & Form1.game.Text & """", AppWinStyle.NormalFocus)
                     End

@@ -160,7 +160,7 @@ Public Class InstallerTests
         Raise(MainForm.Ambiance_Button_11, "OnClick")
         Dim installing = InstallingForm
         Assert.Equal("Installing MOD: Car.cs", installing.Text)
-        Assert.Equal("Car.cs", installing.we.Text)
+        Assert.Equal("Car.cs", installing.modName.Text)
         Raise(installing.Timer1, "OnTick", 2)
         Assert.False(File.Exists(Copy))
         Raise(installing.Timer1, "OnTick")
