@@ -1,15 +1,15 @@
 Public Class Form1
     Private Sub path1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles path1.Click
-        Dim path4 As New FolderBrowserDialog
-        With path4
+        Dim folderDialog As New FolderBrowserDialog
+        With folderDialog
             .Description = "Select GTA San Andreas Cleo Folder"
         End With
-        If path4.ShowDialog = Windows.Forms.DialogResult.OK Then
+        If folderDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' Contains is case-sensitive and matches anywhere in the path, so "Cleo" or "CLEO" is
             ' accepted but "cleo" is rejected.
-            If path4.SelectedPath.Contains("Cleo") Or path4.SelectedPath.Contains("CLEO") Then
+            If folderDialog.SelectedPath.Contains("Cleo") Or folderDialog.SelectedPath.Contains("CLEO") Then
                 ' The trailing "\" lets the stored folder be joined directly with a file name.
-                path1.Text = path4.SelectedPath.TrimEnd("") & "\"
+                path1.Text = folderDialog.SelectedPath.TrimEnd("") & "\"
             Else : MsgBox("The Folder you've selected is not a correct CLEO folder. please choose correctly and try again", vbExclamation)
             End If
 
@@ -27,12 +27,12 @@ Public Class Form1
     End Sub
 
     Private Sub path2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles path2.Click
-        Dim path4 As New FolderBrowserDialog
-        With path4
+        Dim folderDialog As New FolderBrowserDialog
+        With folderDialog
             .Description = "Select GTA San Andreas Folder"
         End With
-        If path4.ShowDialog = Windows.Forms.DialogResult.OK Then
-            path2.Text = path4.SelectedPath.TrimEnd("") & "\"
+        If folderDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
+            path2.Text = folderDialog.SelectedPath.TrimEnd("") & "\"
 
         End If
     End Sub
@@ -73,7 +73,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Ambiance_Label4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles game.Click
+    Private Sub game_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles game.Click
         Dim setgame As New OpenFileDialog
         With setgame
             ' The dialog opens in the chosen game folder, and only the file name without its
