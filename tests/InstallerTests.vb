@@ -1,4 +1,4 @@
-' A test a job of the installer, then the rules the jobs rest on, through the program's default
+' One test for each job of the installer, then the rules the jobs rest on, through the program's default
 ' forms, its handlers and My.Settings, on folders made for each test.
 Public Class InstallerTests
     Implements IDisposable
